@@ -21,7 +21,7 @@ Public Class Form1
             Выбор_папок.Columns.Add("Last write time", 130, HorizontalAlignment.Left)
             Выбор_папок.Columns.Add("Last access time", 130, HorizontalAlignment.Left)
             Выбор_папок.Columns.Add("Attributes", 100, HorizontalAlignment.Left)
-            inSysIMageList(i) = SHGetFileInfo(Nothing, 0, shfi, Marshal.SizeOf(shfi), CInt(SHGFI.SYSICONINDEX Or i))
+            inSysIMageList(i) = SHGetFileInfo("", 0, shfi, Marshal.SizeOf(shfi), CInt(SHGFI.SYSICONINDEX Or i))
             SendMessage(Выбор_папок.Handle, CInt(LVM_SETIMAGELIST), i, inSysIMageList(i))
 
         Next i
