@@ -107,9 +107,9 @@ Public Class Form1
                     fitem = Выбор_папок.Items.Add(Имя_файла.Name, shfi.iIcon)
                     fitem.Tag = Имя_файла.FullName
                     Список_папок.Items.Add(Имя_папки.FullName)
-                    fitem.SubItems.Add(Имя_папки.Extension)
-                    fitem.SubItems.Add(Имя_папки.LastAccessTime)
-                    fitem.SubItems.Add(Имя_папки.CreationTime.ToString())
+                    fitem.SubItems.Add(Имя_папки.CreationTime)
+                    fitem.SubItems.Add(Имя_папки.LastWriteTime)
+                    fitem.SubItems.Add(Имя_папки.LastAccessTime.ToString())
                     fitem.SubItems.Add(Имя_папки.Attributes.ToString())
                 Catch ex As Exception
                 End Try
@@ -123,7 +123,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName.Substring(0, Имя_папок.FullName.Length - 39))
+                    Rename(Имя_папок.FullName, Имя_папок.FullName.Substring(0, Имя_папок.FullName.Length - 39))
                 Next
             Catch ex As Exception
             End Try
@@ -205,7 +205,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{00000315-0000-0000-C000-000000000046}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{00000315-0000-0000-C000-000000000046}")
                 Next
             Catch ex As Exception
             End Try
@@ -221,7 +221,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{21EC2020-3AEA-1069-A2DD-08002B30309D}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{21EC2020-3AEA-1069-A2DD-08002B30309D}")
                 Next
             Catch ex As Exception
             End Try
@@ -237,7 +237,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{6DFD7C5C-2451-11d3-A299-00C04F8EF6AF}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{6DFD7C5C-2451-11d3-A299-00C04F8EF6AF}")
                 Next
             Catch ex As Exception
             End Try
@@ -253,7 +253,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{0DF44EAA-FF21-4412-828E-260A8728E7F1}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{0DF44EAA-FF21-4412-828E-260A8728E7F1}")
                 Next
             Catch ex As Exception
             End Try
@@ -269,7 +269,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{00022602-0000-0000-C000-000000000046}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{00022602-0000-0000-C000-000000000046}")
                 Next
             Catch ex As Exception
             End Try
@@ -285,7 +285,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{00022601-0000-0000-C000-000000000046}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{00022601-0000-0000-C000-000000000046}")
                 Next
             Catch ex As Exception
             End Try
@@ -301,7 +301,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{645FF040-5081-101B-9F08-00AA002F954E}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{645FF040-5081-101B-9F08-00AA002F954E}")
                 Next
             Catch ex As Exception
             End Try
@@ -317,7 +317,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{2227A280-3AEA-1069-A2DE-08002B30309D}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{2227A280-3AEA-1069-A2DE-08002B30309D}")
                 Next
             Catch ex As Exception
             End Try
@@ -333,7 +333,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{208D2C60-3AEA-1069-A2D7-08002B30309D}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{208D2C60-3AEA-1069-A2D7-08002B30309D}")
                 Next
             Catch ex As Exception
             End Try
@@ -349,7 +349,7 @@ Public Class Form1
                     Имя_папок = New System.IO.FileInfo(Список_папок.Items.Item(Выбор_папок.SelectedIndices(Индекс_списка_папок)))
                     Список_папок.Items.RemoveAt(Выбор_папок.SelectedIndices(Индекс_списка_папок))
                     Выбор_папок.Items.Remove(Выбор_папок.SelectedItems(Индекс_списка_папок))
-                    Имя_папок.MoveTo(Имя_папок.FullName & ".{2559a1f1-21d7-11d4-bdaf-00c04f60b9f0}")
+                    Rename(Имя_папок.FullName, Имя_папок.FullName & ".{2559a1f1-21d7-11d4-bdaf-00c04f60b9f0}")
                 Next
             Catch ex As Exception
             End Try

@@ -23,7 +23,7 @@ Module Program
                     If dialog.Modal Then
                         ' Mono's MessageBox draws its text itself, keeping it in a private field.
                         Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                        messages.Add(If(text Is Nothing, dialog.Controls.OfType(Of Label)().First().Text, text.GetValue(dialog)))
+                        messages.Add(If(text Is Nothing, dialog.Controls.OfType(Of Label)().FirstOrDefault()?.Text, text.GetValue(dialog)))
                         Dim box = dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
                         If box IsNot Nothing Then box.Text = answers(messages.Count - 1)
                         dialog.DialogResult = DialogResult.OK
@@ -35,4 +35,10 @@ Module Program
         timer.Start()
         Return messages
     End Function
+
+    ' Clicks a toolbar button, as a user's click does.
+    Sub Press(button As ToolBarButton)
+        Dim click = GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        click.Invoke(button.Parent, {New ToolBarButtonClickEventArgs(button)})
+    End Sub
 End Module
